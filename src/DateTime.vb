@@ -5,12 +5,14 @@ Public Class DateTime
     Private Shared panelInstance As DateTime
 
     ''' <summary>
-    ''' Every caller gets the same panel, created on first call, so its labels and timer state carry
-    ''' over between uses.
+    ''' Every caller gets the same panel, created on first call, so its labels carry over between
+    ''' uses; a panel shown again starts its clock again.
     ''' </summary>
     Public Shared Function GetInstance() As DateTime
         If panelInstance Is Nothing Then
             panelInstance = New DateTime()
+        Else
+            panelInstance.tmrDateTime.Enabled = True
         End If
         Return panelInstance
     End Function
@@ -20,7 +22,7 @@ Public Class DateTime
     Private Sub DateTime_Leave(ByVal sender As Object, _
                 ByVal e As System.EventArgs) _
                 Handles Me.Leave
-        ' Stops the one-second refresh once focus leaves the panel.
+        ' Stops the one-second refresh once focus leaves the panel, until it is shown again.
         Me.tmrDateTime.Enabled = False
     End Sub
 
@@ -56,7 +58,7 @@ Public Class DateTime
             End If
 
             ' Enabled only after every label is filled, so if any read above throws, the clock
-            ' labels are never refreshed.
+            ' labels are not refreshed until the panel is shown again.
             Me.tmrDateTime.Enabled = True
 
         Catch oEx As Exception

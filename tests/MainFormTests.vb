@@ -73,6 +73,9 @@ Public Class MainFormTests
             Application.DoEvents()
 
             Assert.False(panel.tmrDateTime.Enabled)
+
+            ChooseDateAndTime()
+            Assert.True(panel.tmrDateTime.Enabled)
         Finally
             ' The panel is one for all the tests: start its clock again for the others.
             panel.tmrDateTime.Enabled = True

@@ -12,7 +12,7 @@ Partial Class DateTime
         MyBase.Dispose(disposing)
     End Sub
     Friend WithEvents lblDateTime As System.Windows.Forms.Label
-    Friend WithEvents picOperatingSystem As System.Windows.Forms.PictureBox
+    Friend WithEvents picDateTime As System.Windows.Forms.PictureBox
     Friend WithEvents lblLocalDateTime As System.Windows.Forms.Label
     Friend WithEvents lblOffsetFromUTC As System.Windows.Forms.Label
     Friend WithEvents lblTimeZone As System.Windows.Forms.Label
@@ -38,7 +38,7 @@ Partial Class DateTime
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.lblDateTime = New System.Windows.Forms.Label()
-        Me.picOperatingSystem = New System.Windows.Forms.PictureBox()
+        Me.picDateTime = New System.Windows.Forms.PictureBox()
         Me.lblLocalDateTime = New System.Windows.Forms.Label()
         Me.lblOffsetFromUTC = New System.Windows.Forms.Label()
         Me.lblTimeZone = New System.Windows.Forms.Label()
@@ -60,7 +60,7 @@ Partial Class DateTime
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
-        CType(Me.picOperatingSystem, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picDateTime, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'lblDateTime
@@ -75,15 +75,15 @@ Partial Class DateTime
         Me.lblDateTime.TabIndex = 3
         Me.lblDateTime.Text = "Date and Time"
         '
-        'picOperatingSystem
+        'picDateTime
         '
-        Me.picOperatingSystem.BackColor = System.Drawing.Color.Transparent
-        Me.picOperatingSystem.Image = Global.SystemInformation.My.Resources.Resources.Date_Time_48x48
-        Me.picOperatingSystem.Location = New System.Drawing.Point(16, 16)
-        Me.picOperatingSystem.Name = "picOperatingSystem"
-        Me.picOperatingSystem.Size = New System.Drawing.Size(48, 48)
-        Me.picOperatingSystem.TabIndex = 2
-        Me.picOperatingSystem.TabStop = False
+        Me.picDateTime.BackColor = System.Drawing.Color.Transparent
+        Me.picDateTime.Image = Global.SystemInformation.My.Resources.Resources.Date_Time_48x48
+        Me.picDateTime.Location = New System.Drawing.Point(16, 16)
+        Me.picDateTime.Name = "picDateTime"
+        Me.picDateTime.Size = New System.Drawing.Size(48, 48)
+        Me.picDateTime.TabIndex = 2
+        Me.picDateTime.TabStop = False
         '
         'lblLocalDateTime
         '
@@ -318,9 +318,9 @@ Partial Class DateTime
         Me.Controls.Add(Me.lblCurrentDateTime)
         Me.Controls.Add(Me.lblSeparator)
         Me.Controls.Add(Me.lblDateTime)
-        Me.Controls.Add(Me.picOperatingSystem)
+        Me.Controls.Add(Me.picDateTime)
         Me.Name = "DateTime"
-        CType(Me.picOperatingSystem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.picDateTime, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

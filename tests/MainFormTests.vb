@@ -35,7 +35,7 @@ Public Class MainFormTests
 
         Assert.Same(panel, window.pnlTask.Controls(0))
         Assert.True(panel.Visible)
-        Assert.NotNull(panel.picOperatingSystem.Image)
+        Assert.NotNull(panel.picDateTime.Image)
         Assert.NotNull(panel.BackgroundImage)
         Assert.Equal("ACST", panel.lblTimeZone.Text)
         Dim offset As Double = If(panel.lblDaylight.Text = "Daylight Savings Is In Effect", 10.5, 9.5)

@@ -25,7 +25,7 @@ Partial Class DateTime
     Friend WithEvents lblDaylightStartTime As System.Windows.Forms.Label
     Friend WithEvents lblDaylightStartDate As System.Windows.Forms.Label
     Friend WithEvents lblDaylight As System.Windows.Forms.Label
-    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents lblDaylightSeparator As System.Windows.Forms.Label
     Friend WithEvents lblDaylightEndTime As System.Windows.Forms.Label
     Friend WithEvents tmrDateTime As System.Windows.Forms.Timer
     'Required by the Windows Form Designer
@@ -51,15 +51,15 @@ Partial Class DateTime
         Me.lblDaylightStartTime = New System.Windows.Forms.Label()
         Me.lblDaylightStartDate = New System.Windows.Forms.Label()
         Me.lblDaylight = New System.Windows.Forms.Label()
-        Me.Label6 = New System.Windows.Forms.Label()
+        Me.lblDaylightSeparator = New System.Windows.Forms.Label()
         Me.lblDaylightEndTime = New System.Windows.Forms.Label()
         Me.tmrDateTime = New System.Windows.Forms.Timer(Me.components)
         Me.lblOffset = New System.Windows.Forms.Label()
         Me.lblZone = New System.Windows.Forms.Label()
-        Me.Label1 = New System.Windows.Forms.Label()
-        Me.Label2 = New System.Windows.Forms.Label()
-        Me.Label3 = New System.Windows.Forms.Label()
-        Me.Label4 = New System.Windows.Forms.Label()
+        Me.lblStartDate = New System.Windows.Forms.Label()
+        Me.lblStartTime = New System.Windows.Forms.Label()
+        Me.lblEndDate = New System.Windows.Forms.Label()
+        Me.lblEndTime = New System.Windows.Forms.Label()
         CType(Me.picDateTime, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -204,15 +204,15 @@ Partial Class DateTime
         Me.lblDaylight.TabIndex = 25
         Me.lblDaylight.Text = "Daylight Savings Time Is Not In Effect"
         '
-        'Label6
+        'lblDaylightSeparator
         '
-        Me.Label6.BackColor = System.Drawing.Color.Black
-        Me.Label6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Label6.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.Label6.Location = New System.Drawing.Point(80, 232)
-        Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(411, 3)
-        Me.Label6.TabIndex = 24
+        Me.lblDaylightSeparator.BackColor = System.Drawing.Color.Black
+        Me.lblDaylightSeparator.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lblDaylightSeparator.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.lblDaylightSeparator.Location = New System.Drawing.Point(80, 232)
+        Me.lblDaylightSeparator.Name = "lblDaylightSeparator"
+        Me.lblDaylightSeparator.Size = New System.Drawing.Size(411, 3)
+        Me.lblDaylightSeparator.TabIndex = 24
         '
         'lblDaylightEndTime
         '
@@ -249,58 +249,58 @@ Partial Class DateTime
         Me.lblZone.TabIndex = 35
         Me.lblZone.Text = "Time Zone:"
         '
-        'Label1
+        'lblStartDate
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.BackColor = System.Drawing.Color.Transparent
-        Me.Label1.ForeColor = System.Drawing.Color.DarkBlue
-        Me.Label1.Location = New System.Drawing.Point(80, 244)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(151, 15)
-        Me.Label1.TabIndex = 36
-        Me.Label1.Text = "Daylight Savings Start Date:"
+        Me.lblStartDate.AutoSize = True
+        Me.lblStartDate.BackColor = System.Drawing.Color.Transparent
+        Me.lblStartDate.ForeColor = System.Drawing.Color.DarkBlue
+        Me.lblStartDate.Location = New System.Drawing.Point(80, 244)
+        Me.lblStartDate.Name = "lblStartDate"
+        Me.lblStartDate.Size = New System.Drawing.Size(151, 15)
+        Me.lblStartDate.TabIndex = 36
+        Me.lblStartDate.Text = "Daylight Savings Start Date:"
         '
-        'Label2
+        'lblStartTime
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.BackColor = System.Drawing.Color.Transparent
-        Me.Label2.ForeColor = System.Drawing.Color.DarkBlue
-        Me.Label2.Location = New System.Drawing.Point(80, 269)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(157, 15)
-        Me.Label2.TabIndex = 37
-        Me.Label2.Text = "Daylight Savings Start Time: "
+        Me.lblStartTime.AutoSize = True
+        Me.lblStartTime.BackColor = System.Drawing.Color.Transparent
+        Me.lblStartTime.ForeColor = System.Drawing.Color.DarkBlue
+        Me.lblStartTime.Location = New System.Drawing.Point(80, 269)
+        Me.lblStartTime.Name = "lblStartTime"
+        Me.lblStartTime.Size = New System.Drawing.Size(157, 15)
+        Me.lblStartTime.TabIndex = 37
+        Me.lblStartTime.Text = "Daylight Savings Start Time: "
         '
-        'Label3
+        'lblEndDate
         '
-        Me.Label3.AutoSize = True
-        Me.Label3.BackColor = System.Drawing.Color.Transparent
-        Me.Label3.ForeColor = System.Drawing.Color.DarkBlue
-        Me.Label3.Location = New System.Drawing.Point(80, 294)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(150, 15)
-        Me.Label3.TabIndex = 38
-        Me.Label3.Text = "Daylight Savings End Date: "
+        Me.lblEndDate.AutoSize = True
+        Me.lblEndDate.BackColor = System.Drawing.Color.Transparent
+        Me.lblEndDate.ForeColor = System.Drawing.Color.DarkBlue
+        Me.lblEndDate.Location = New System.Drawing.Point(80, 294)
+        Me.lblEndDate.Name = "lblEndDate"
+        Me.lblEndDate.Size = New System.Drawing.Size(150, 15)
+        Me.lblEndDate.TabIndex = 38
+        Me.lblEndDate.Text = "Daylight Savings End Date: "
         '
-        'Label4
+        'lblEndTime
         '
-        Me.Label4.AutoSize = True
-        Me.Label4.BackColor = System.Drawing.Color.Transparent
-        Me.Label4.ForeColor = System.Drawing.Color.DarkBlue
-        Me.Label4.Location = New System.Drawing.Point(80, 319)
-        Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(148, 15)
-        Me.Label4.TabIndex = 39
-        Me.Label4.Text = "Daylight Saving End Time: "
+        Me.lblEndTime.AutoSize = True
+        Me.lblEndTime.BackColor = System.Drawing.Color.Transparent
+        Me.lblEndTime.ForeColor = System.Drawing.Color.DarkBlue
+        Me.lblEndTime.Location = New System.Drawing.Point(80, 319)
+        Me.lblEndTime.Name = "lblEndTime"
+        Me.lblEndTime.Size = New System.Drawing.Size(148, 15)
+        Me.lblEndTime.TabIndex = 39
+        Me.lblEndTime.Text = "Daylight Saving End Time: "
         '
         'DateTime
         '
         Me.BackColor = System.Drawing.SystemColors.Control
         Me.BackgroundImage = Global.SystemInformation.My.Resources.Resources.Background_Off_White
-        Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lblEndTime)
+        Me.Controls.Add(Me.lblEndDate)
+        Me.Controls.Add(Me.lblStartTime)
+        Me.Controls.Add(Me.lblStartDate)
         Me.Controls.Add(Me.lblZone)
         Me.Controls.Add(Me.lblOffset)
         Me.Controls.Add(Me.lblDaylightEndTime)
@@ -308,7 +308,7 @@ Partial Class DateTime
         Me.Controls.Add(Me.lblDaylightStartTime)
         Me.Controls.Add(Me.lblDaylightStartDate)
         Me.Controls.Add(Me.lblDaylight)
-        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.lblDaylightSeparator)
         Me.Controls.Add(Me.lblLocal)
         Me.Controls.Add(Me.lblUniversalDateTime)
         Me.Controls.Add(Me.lblUniversal)
@@ -327,9 +327,9 @@ Partial Class DateTime
     End Sub
     Friend WithEvents lblOffset As System.Windows.Forms.Label
     Friend WithEvents lblZone As System.Windows.Forms.Label
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents lblStartDate As System.Windows.Forms.Label
+    Friend WithEvents lblStartTime As System.Windows.Forms.Label
+    Friend WithEvents lblEndDate As System.Windows.Forms.Label
+    Friend WithEvents lblEndTime As System.Windows.Forms.Label
 
 End Class
